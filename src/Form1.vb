@@ -49,8 +49,7 @@ Public Class Form1
             origin.X = Me.Location.X
             origin.Y = Me.Location.Y
             ' The moves do not cancel out. The first four sum to (-4, -12) and the next three to
-            ' (-44, -32), so after the shake the window sits 48 px left of and 44 px above where
-            ' it started.
+            ' (-44, -32), so after the shake the window is put back at origin, where it started.
             Me.Location = New Point(Me.Location.X + 40, Me.Location.Y + 20)
             ' Each Sleep blocks the UI thread. The eight 50 ms pauses freeze the form for about
             ' 400 ms, and the sound played afterwards blocks it further until it ends.
@@ -69,6 +68,7 @@ Public Class Form1
             System.Threading.Thread.Sleep(50)
             Me.Location = New Point(Me.Location.X + 16, Me.Location.Y + 8)
             System.Threading.Thread.Sleep(50)
+            Me.Location = origin
             ' Blocks until the sound finishes, so the message box appears only after it.
             My.Computer.Audio.Play(My.Resources.o, AudioPlayMode.WaitToComplete)
             MsgBox("再玩一次吧!", , "")
