@@ -45,7 +45,7 @@ Public Class Form1Tests
     ''' Starts a round and guesses as a player would, halving the range that each miss shows, until
     ''' the right guess. Each miss must move exactly the bound on its side of the secret.
     ''' </summary>
-    Private Shared Function Win(f As Form) As Integer
+    Private Shared Sub Win(f As Form)
         Click(f, "Button1")
         Dim lowest = 1, highest = 100
         Dim above As New List(Of Integer), below As New List(Of Integer)
@@ -58,7 +58,7 @@ Public Class Form1Tests
             If f.Controls("Button3").Visible Then
                 Assert.All(above, Sub(g) Assert.True(g > guess))
                 Assert.All(below, Sub(g) Assert.True(g < guess))
-                Return guess
+                Return
             ElseIf f.Controls("Label4").Text = guess.ToString() Then
                 Assert.Equal(lower, f.Controls("Label1").Text)
                 above.Add(guess)
@@ -70,7 +70,7 @@ Public Class Form1Tests
                 lowest = guess + 1
             End If
         Loop
-    End Function
+    End Sub
 
     <Fact>
     Public Sub StartOpensForm1WithOnlyTheStartButtonOffered()
