@@ -77,16 +77,16 @@ Public Class Form1
             Button3.Visible = True
             Button2.Visible = False
         Else
-            ' The guess is above b, so it becomes the new upper bound. The equal case was handled
-            ' earlier, so exactly one of this test and the next is true.
-            If b < TextBox1.Text Then
+            ' The guess is above b and below the upper bound, so it becomes the new upper bound. A
+            ' guess outside the range leaves it. The equal case was handled earlier.
+            If b < TextBox1.Text AndAlso CDbl(TextBox1.Text) < Label4.Text Then
 
                 Label4.Text = TextBox1.Text
 
             End If
-            ' The guess is below b, so it becomes the new lower bound. The text is stored as
-            ' typed. For example, "12.5" becomes the bound and later matches no clip.
-            If b > TextBox1.Text Then
+            ' The guess is below b and above the lower bound, so it becomes the new lower bound. The
+            ' text is stored as typed. For example, "12.5" becomes the bound and later matches no clip.
+            If b > TextBox1.Text AndAlso CDbl(TextBox1.Text) > Label1.Text Then
 
                 Label1.Text = TextBox1.Text
 
