@@ -6,10 +6,11 @@
 Public Class Form1
     Dim origin As Point
     ''' <summary>
-    ''' b is the secret number, 1 to 100 once Button1 has been clicked, and 0 before that. t is the
-    ''' exit countdown. It starts at 10, only Timer1 lowers it, and nothing sets it back.
+    ''' secret is the number to guess, 1 to 100 once Button1 has been clicked, and 0 before that.
+    ''' countdown is the exit countdown. It starts at 10, only Timer1 lowers it, and nothing sets it
+    ''' back.
     ''' </summary>
-    Dim b As Integer, t As Integer = 10
+    Dim secret As Integer, countdown As Integer = 10
 
     ''' <summary>
     ''' The game starts with only Button1 offered. Button2 and Button3 stay hidden until a round
@@ -30,11 +31,11 @@ Public Class Form1
         ' every launch, so the first secret would repeat each run.
         Randomize()
         ' Rnd returns a value in [0, 1). Times 100 and truncated by Int gives 0 to 99, and adding
-        ' 1 gives 1 to 100. Example: Rnd = 0.4237 gives 42.37, Int gives 42, so b is 43.
-        b = Int(Rnd() * 100) + 1
+        ' 1 gives 1 to 100. Example: Rnd = 0.4237 gives 42.37, Int gives 42, so secret is 43.
+        secret = Int(Rnd() * 100) + 1
 
-        ' The check button appears only after b is drawn, so a guess is never compared against the
-        ' initial 0. Hiding Button1 keeps b fixed for the rest of the round.
+        ' The check button appears only after secret is drawn, so a guess is never compared against
+        ' the initial 0. Hiding Button1 keeps secret fixed for the rest of the round.
         Button2.Visible = True
         Button1.Visible = False
     End Sub
@@ -42,10 +43,10 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' IsNumeric must run first. The comparisons below turn TextBox1.Text into a number, and
         ' text such as "abc" would throw InvalidCastException there. Because the text is converted
-        ' rather than matched as a string, "42.0" counts as a hit when b is 42.
+        ' rather than matched as a string, "42.0" counts as a hit when secret is 42.
         If Not IsNumeric(TextBox1.Text) Then
             MsgBox("想打啊!仲吾輸入數字!", , "")
-        ElseIf b = TextBox1.Text Then
+        ElseIf secret = TextBox1.Text Then
             origin.X = Me.Location.X
             origin.Y = Me.Location.Y
             ' The moves do not cancel out. The first four sum to (-4, -12) and the next three to
@@ -73,20 +74,20 @@ Public Class Form1
             My.Computer.Audio.Play(My.Resources.o, AudioPlayMode.WaitToComplete)
             MsgBox("再玩一次吧!", , "")
             ' The round is over. No more guesses are taken until Button3 resets the range and
-            ' Button1 draws a new b.
+            ' Button1 draws a new secret.
             Button3.Visible = True
             Button2.Visible = False
         Else
-            ' The guess is above b and below the upper bound, so it becomes the new upper bound. A
-            ' guess outside the range leaves it. The equal case was handled earlier.
-            If b < TextBox1.Text AndAlso CDbl(TextBox1.Text) < Label4.Text Then
+            ' The guess is above secret and below the upper bound, so it becomes the new upper bound.
+            ' A guess outside the range leaves it. The equal case was handled earlier.
+            If secret < TextBox1.Text AndAlso CDbl(TextBox1.Text) < Label4.Text Then
 
                 Label4.Text = TextBox1.Text
 
             End If
-            ' The guess is below b and above the lower bound, so it becomes the new lower bound. The
-            ' text is stored as typed. For example, "12.5" becomes the bound and later matches no clip.
-            If b > TextBox1.Text AndAlso CDbl(TextBox1.Text) > Label1.Text Then
+            ' The guess is below secret and above the lower bound, so it becomes the new lower bound.
+            ' The text is stored as typed. For example, "12.5" becomes the bound and later matches no clip.
+            If secret > TextBox1.Text AndAlso CDbl(TextBox1.Text) > Label1.Text Then
 
                 Label1.Text = TextBox1.Text
 
@@ -710,7 +711,7 @@ Public Class Form1
     ''' <summary>
     ''' Returns to the start of a round. The bounds go back to 1 and 100, assigned as integers and
     ''' stored as the text "1" and "100". The box is cleared and Button1 is shown so the next click
-    ''' draws a new b. t and Timer1 are left as they are.
+    ''' draws a new secret. countdown and Timer1 are left as they are.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         TextBox1.Text = ""
@@ -722,15 +723,15 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Only shows a message. Neither b nor the bounds are read or changed.
+    ''' Only shows a message. Neither secret nor the bounds are read or changed.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         MsgBox("作敝是不對的!慢慢估吧!", , "")
     End Sub
 
     ''' <summary>
-    ''' Starts the countdown. Label8 shows 10 to match the starting value of t. With Timer1's
-    ''' interval of 430 ms, the ten ticks take about 4.3 s from click to exit.
+    ''' Starts the countdown. Label8 shows 10 to match the starting value of countdown. With
+    ''' Timer1's interval of 430 ms, the ten ticks take about 4.3 s from click to exit.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Label7.Text = "警告!!自爆程序以啟動!!"
@@ -739,9 +740,10 @@ Public Class Form1
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        ' t is lowered before it is shown, so the first tick displays 9 and the tenth displays 0.
-        t = t - 1
-        Label8.Text = t
+        ' countdown is lowered before it is shown, so the first tick displays 9 and the tenth
+        ' displays 0.
+        countdown = countdown - 1
+        Label8.Text = countdown
         PictureBox1.Visible = True
         ' Label8.Text is compared as a number. End stops the process at once, without raising
         ' FormClosing or FormClosed. With ControlBox off the title bar shows no close button, so
